@@ -1,0 +1,3 @@
+Public Class Options
+
+End Class
