@@ -63,7 +63,7 @@ Public Class EditingTests
     ' Mono's RichTextBox gives the first character's font for a mixed selection, never Nothing,
     ' so the branch that leaves a mixed selection alone can't be reached here.
     <Fact>
-    Public Sub IncreaseSizeAddsTwoPointsAndKeepsFamilyAndStyle()
+    Public Sub IncreaseAndDecreaseSizeStepByTwoPointsAndKeepFamilyAndStyle()
         Dim editor = NewEditor()
         Dim box = editor.RichTextBox1
         box.Text = "ab"
@@ -72,8 +72,13 @@ Public Class EditingTests
         editor.IncreaseSizeToolStripMenuItem.PerformClick()
         editor.ToolStripButton13.PerformClick()
         Assert.Equal(16, box.SelectionFont.Size)
+        editor.DecreaseSizeToolStripMenuItem.PerformClick()
+        Assert.Equal(14, box.SelectionFont.Size)
         Assert.Equal(FontStyle.Italic, box.SelectionFont.Style)
         Assert.Equal(box.Font.Name, box.SelectionFont.Name)
+        box.SelectionFont = New Font(box.Font.FontFamily, 2, FontStyle.Italic)
+        editor.DecreaseSizeToolStripMenuItem.PerformClick()
+        Assert.Equal(2, box.SelectionFont.Size)
         editor.Close()
     End Sub
 
