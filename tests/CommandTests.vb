@@ -135,6 +135,27 @@ Public Class CommandTests
         editor.Close()
     End Sub
 
+    ' Nothing, not even root, can make a file in /proc.
+    <Fact>
+    Public Sub SaveWritesRtfOrSaysWhyItCouldNot()
+        Dim editor = NewEditor()
+        editor.RichTextBox1.Text = "saved words"
+        Dim target = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() + ".jot")
+        Try
+            Using AnswerFileDialog(target)
+                Assert.Equal(0, CountMessageBoxes(Sub() editor.SaveToolStripMenuItem.PerformClick()))
+            End Using
+            Assert.StartsWith("{\rtf", File.ReadAllText(target))
+            Assert.Contains("saved words", File.ReadAllText(target))
+        Finally
+            File.Delete(target)
+        End Try
+        Using AnswerFileDialog("/proc/saved.rtf")
+            Assert.Equal(1, CountMessageBoxes(Sub() editor.SaveToolStripMenuItem.PerformClick()))
+        End Using
+        editor.Close()
+    End Sub
+
     <Fact>
     Public Sub LoadAutosaveLoadsTheAutosaveFileOrSaysThereIsNone()
         Dim autosave = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\Autosave.jas"

@@ -45,6 +45,20 @@ Module TestSupport
         Return count
     End Function
 
+    ''' <summary>Answers the next file dialog with fileName, as a user types it and clicks OK.</summary>
+    Function AnswerFileDialog(fileName As String) As IDisposable
+        Dim answerer As New Timer With {.Interval = 100}
+        AddHandler answerer.Tick, Sub()
+                                      Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
+                                      If dialog Is Nothing Then Return
+                                      answerer.Stop()
+                                      dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                      CType(dialog.AcceptButton, Button).PerformClick()
+                                  End Sub
+        answerer.Start()
+        Return answerer
+    End Function
+
     ''' <summary>Answers one request at the tests' update address with body.</summary>
     Function ServeVersion(body As String) As IDisposable
         Dim listener As New HttpListener()
