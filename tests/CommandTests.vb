@@ -135,6 +135,23 @@ Public Class CommandTests
         editor.Close()
     End Sub
 
+    <Fact>
+    Public Sub InsertImageSaysWhenTheFileIsNoPicture()
+        Dim editor = NewEditor()
+        editor.RichTextBox1.Text = "kept"
+        Dim notAPicture = Path.GetTempFileName()
+        File.WriteAllText(notAPicture, "plain words")
+        Try
+            Using AnswerFileDialog(notAPicture)
+                Assert.Equal(1, CountMessageBoxes(Sub() editor.InsertImageToolStripMenuItem.PerformClick()))
+            End Using
+            Assert.Equal("kept", editor.RichTextBox1.Text)
+        Finally
+            File.Delete(notAPicture)
+        End Try
+        editor.Close()
+    End Sub
+
     ' Nothing, not even root, can make a file in /proc.
     <Fact>
     Public Sub SaveWritesRtfOrSaysWhyItCouldNot()
