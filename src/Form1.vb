@@ -10,13 +10,8 @@ Partial Class Form1
     Friend WithEvents DecreaseSizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
-    ''' Dim at class level makes this field Private to Form1, visible to every part of this partial
-    ''' class. It has no New, so it stays Nothing until code assigns an instance, and any member
-    ''' call before that throws NullReferenceException. The short name Synthesis resolves only
-    ''' through the Imports System.Speech line at the top of this file, and it needs a project
-    ''' reference to the System.Speech assembly. It is not declared WithEvents, so no Handles clause
-    ''' can attach to its events; handlers must be wired with AddHandler.
+    ''' The voice behind the speech toolbar; it stays Nothing until the first Start makes it.
     ''' </summary>
-    Dim SpchSynth As Synthesis.SpeechSynthesizer
+    Dim SpeechSynth As Synthesis.SpeechSynthesizer
 
 End Class

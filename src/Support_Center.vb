@@ -31,9 +31,9 @@ Public Class Support_Center
     Private Sub PictureBox3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         ' Each click opens a separate documentation window, and the guide is appended to whatever
         ' that new window already holds.
-        Dim f1 As New Form1()
-        f1.Show()
-        f1.RichTextBox1.Text += "DaldaLor Documentation" + vbNewLine + "Brief Guide to Jot's Features" + vbNewLine + vbNewLine +
+        Dim documentation As New Form1()
+        documentation.Show()
+        documentation.RichTextBox1.Text += "DaldaLor Documentation" + vbNewLine + "Brief Guide to Jot's Features" + vbNewLine + vbNewLine +
             "The program is a full-windowed text application that lets you edit, and jot down notes with the" +
             " least screen space as possible. Every feature can be accessed by right-clicking on the text area." +
             " File controls, window options, formatting, tools, and many other features are accessable " +
@@ -49,8 +49,8 @@ Public Class Support_Center
            vbNewLine + vbNewLine + "That's basically it!" + vbNewLine + vbNewLine + "We hope you enjoy and take advantage of Jot and all of its wonderful features." +
            " Don't forget to tell others and distribute this software. If you have any questions and concerns," +
            " email us at: " + "support@notes-help.example" + vbNewLine + vbNewLine + "Enjoy!"
-        f1.RichTextBox1.ReadOnly = True
-        f1.Text = "DaldaLor - Documentation"
+        documentation.RichTextBox1.ReadOnly = True
+        documentation.Text = "DaldaLor - Documentation"
     End Sub
 
     Private Sub PictureBox4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
